@@ -167,4 +167,21 @@ Public Class main
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         helpfrm.ShowDialog()
     End Sub
+
+    ' True when a well-known web address answers; any failure means no connection.
+    Public Function CheckForInternetConnection() As Boolean
+        Try
+            Using client As New Net.WebClient
+                client.DownloadString("http://www.google.com")
+            End Using
+            Return True
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
+
+    ' True when the line holds a letter, so that it has words to translate.
+    Public Function CheckForAlphaCharacters(ByVal StringToCheck As String) As Boolean
+        Return StringToCheck.Any(AddressOf Char.IsLetter)
+    End Function
 End Class

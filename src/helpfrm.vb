@@ -1,0 +1,3 @@
+Public Class helpfrm
+
+End Class
