@@ -32,6 +32,9 @@ Public MustInherit Class Part
     End Sub
 
     Public Overrides Function Invoke(msg As IMessage) As IMessage
+        If TypeOf msg Is IConstructionCallMessage Then
+            Return EnterpriseServicesHelper.CreateConstructionReturnMessage(CType(msg, IConstructionCallMessage), GetTransparentProxy())
+        End If
         Dim request = CType(msg, IMethodCallMessage)
         Dim result = Answer(request.MethodName, request.Args)
         Dim returns = CType(request.MethodBase, MethodInfo).ReturnType
@@ -70,6 +73,11 @@ Public Class Engine
         page.Address = url
         loadFinished?.Invoke(GetTransparentProxy(), New LoadFinishedEventArgs(url))
     End Sub
+
+    ''' <summary>Loads the page again at the address it was opened at, if any.</summary>
+    Public Sub Reload()
+        If page.Address IsNot Nothing Then Open(page.Address)
+    End Sub
 End Class
 
 Public Class Navigation
@@ -84,6 +92,7 @@ Public Class Navigation
 
     Protected Overrides Function Answer(name As String, args As Object()) As Object
         If name = "Go" AndAlso args.Length = 1 AndAlso TypeOf args(0) Is String Then engine.Open(CStr(args(0)))
+        If name = "Reload" Then engine.Reload()
         Return Nothing
     End Function
 End Class
