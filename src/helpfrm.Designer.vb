@@ -37,7 +37,7 @@ Partial Class helpfrm
         Me.CarbonFiberTheme1.Font = New System.Drawing.Font("Verdana", 8.0!)
         Me.CarbonFiberTheme1.Location = New System.Drawing.Point(0, 0)
         Me.CarbonFiberTheme1.Name = "CarbonFiberTheme1"
-        Me.CarbonFiberTheme1.Size = New System.Drawing.Size(393, 300)
+        Me.CarbonFiberTheme1.Size = New System.Drawing.Size(393, 240)
         Me.CarbonFiberTheme1.TabIndex = 0
         Me.CarbonFiberTheme1.Text = "Sinhala Sub Machine v2 : Help"
         '
@@ -56,7 +56,7 @@ Partial Class helpfrm
         Me.Label1.ForeColor = System.Drawing.Color.White
         Me.Label1.Location = New System.Drawing.Point(15, 45)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(363, 240)
+        Me.Label1.Size = New System.Drawing.Size(363, 180)
         Me.Label1.TabIndex = 2
         Me.Label1.Text = "1. Click ""browse.."" and choose a subtitle file. Its lines appear in Sub Preview." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "2. Click START OVER. The lines are translated one by one into Sinhala and appear in Translated Scheme; the bar shows how far it has come." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
@@ -68,7 +68,7 @@ Partial Class helpfrm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(393, 300)
+        Me.ClientSize = New System.Drawing.Size(393, 240)
         Me.Controls.Add(Me.CarbonFiberTheme1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.MaximizeBox = False
