@@ -202,6 +202,16 @@ End Class
 Public Class CarbonFiberLabel
     Inherits ThemeControl
 
+    Protected Overrides Sub OnTextChanged(e As EventArgs)
+        MyBase.OnTextChanged(e)
+        Size = TextRenderer.MeasureText(Text, Font, Size.Empty, TextFormatFlags.NoPadding)
+    End Sub
+
+    Protected Overrides Sub OnFontChanged(e As EventArgs)
+        MyBase.OnFontChanged(e)
+        Size = TextRenderer.MeasureText(Text, Font, Size.Empty, TextFormatFlags.NoPadding)
+    End Sub
+
     Protected Overrides Sub OnPaint(e As PaintEventArgs)
         PaintBack(e.Graphics)
         DrawCaption(e.Graphics, ClientRectangle, GetColor("Text", ForeColor), TextFormatFlags.Left Or TextFormatFlags.NoPadding)

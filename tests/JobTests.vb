@@ -67,6 +67,7 @@ Public Class JobTests
         Answer(Sub() RunUntil(Function() window.lbl.Text = "Status : 100% Complete"), Sub(box) message = Dismiss(box))
         Assert.Equal({"1", "00:00:01,000 --> 00:00:02,000", "හඉ ටහඑරඑ", vbCrLf, "2", "බයඑ"}, window.CarbonFiberListBox3.Items.Cast(Of String)())
         Assert.StartsWith("Done!", message)
+        Assert.True(window.lbl.Width >= TextRenderer.MeasureText(window.lbl.Text, window.lbl.Font, Size.Empty, TextFormatFlags.NoPadding).Width)
         Assert.False(window.Timer1.Enabled)
         Assert.True(window.CarbonFiberButton2.Enabled)
         Assert.Equal(0.0, window.CarbonFiberProgressBar1.Progress)
