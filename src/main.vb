@@ -55,6 +55,7 @@ Public Class main
             CarbonFiberButton4.Visible = True
             CarbonFiberButton3.Visible = False
             lbl.Text = "Status : Running"
+            wb.Document.GetElementById("source").SetAttribute("Value", "")
         Catch ex As Exception
             Exit Sub
         End Try
@@ -62,7 +63,7 @@ Public Class main
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         ' Percentage of lines stepped so far, e.g. index 50 of 200 items gives 25.
-        CarbonFiberProgressBar1.Progress = Math.Round(Val(CarbonFiberListBox1.SelectedIndex.ToString / CarbonFiberListBox1.Items.Count.ToString * 100), 0)
+        CarbonFiberProgressBar1.Progress = Math.Round(Val(If(CarbonFiberListBox1.SelectedIndex = -1, CarbonFiberListBox1.Items.Count, CarbonFiberListBox1.SelectedIndex).ToString / CarbonFiberListBox1.Items.Count.ToString * 100), 0)
         CarbonFiberListBox3.TopIndex = CarbonFiberListBox3.Items.Count - 1
         ' The result read here belongs to the line written into "source" on the previous tick, so
         ' each translation lags one tick behind, and the interval is the time the page gets to
@@ -86,24 +87,27 @@ Public Class main
             CarbonFiberProgressBar1.Progress = 0
             lbl.Text = "Status : 100% Complete"
         Else
-            If CarbonFiberListBox1.SelectedIndex < CarbonFiberListBox1.Items.Count - 1 Then
+            ' After the last line the selection is cleared (-1), so that line is handled too.
+            If CarbonFiberListBox1.SelectedIndex > -1 Then
                 If CheckForAlphaCharacters(CarbonFiberListBox1.SelectedItem.ToString) Then
                     wb.Document.GetElementById("source").SetAttribute("Value", CarbonFiberListBox1.SelectedItem.ToString)
-                    CarbonFiberListBox1.SelectedIndex = CarbonFiberListBox1.SelectedIndex + 1
+                    CarbonFiberListBox1.SelectedIndex = If(CarbonFiberListBox1.SelectedIndex < CarbonFiberListBox1.Items.Count - 1, CarbonFiberListBox1.SelectedIndex + 1, -1)
 
                 ElseIf CarbonFiberListBox1.SelectedItem.ToString = "" Then
                     ' Clearing "source" stops the previous text from being read back again, and
                     ' the blank line is kept in the output.
                     wb.Document.GetElementById("source").SetAttribute("Value", "")
-                    CarbonFiberListBox1.SelectedIndex = CarbonFiberListBox1.SelectedIndex + 1
-                    CarbonFiberListBox3.Items.Add(vbCrLf)
+                    CarbonFiberListBox1.SelectedIndex = If(CarbonFiberListBox1.SelectedIndex < CarbonFiberListBox1.Items.Count - 1, CarbonFiberListBox1.SelectedIndex + 1, -1)
+                    CarbonFiberListBox3.Items.Add("")
                 Else
-                    ' Non-empty lines that fail the alpha check are copied unchanged.
+                    ' Non-empty lines that fail the alpha check are copied unchanged, and "source"
+                    ' is cleared as for a blank line.
+                    wb.Document.GetElementById("source").SetAttribute("Value", "")
                     CarbonFiberListBox3.Items.Add(CarbonFiberListBox1.SelectedItem.ToString)
-                    CarbonFiberListBox1.SelectedIndex = CarbonFiberListBox1.SelectedIndex + 1
+                    CarbonFiberListBox1.SelectedIndex = If(CarbonFiberListBox1.SelectedIndex < CarbonFiberListBox1.Items.Count - 1, CarbonFiberListBox1.SelectedIndex + 1, -1)
                 End If
             Else
-                ' The result check above runs before done is set, so the previous line's
+                ' The result check above runs before done is set, so the last line's
                 ' translation is still collected; the completion branch then runs on the next
                 ' tick.
                 done = True

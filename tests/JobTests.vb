@@ -60,12 +60,14 @@ Public Class JobTests
 
     <Fact>
     Public Sub StartOverTranslatesEachLineWithLetters()
-        window.CarbonFiberListBox1.Items.AddRange({"1", "00:00:01,000 --> 00:00:02,000", "Hi there", "", "2", "Bye", ""})
+        window.CarbonFiberListBox1.Items.AddRange({"1", "00:00:01,000 --> 00:00:02,000", "Hi there", "...", "", "2", "Bye"})
         window.Timer1.Interval = 10
-        Click(window.CarbonFiberButton2)
         Dim message As String = Nothing
-        Answer(Sub() RunUntil(Function() window.lbl.Text = "Status : 100% Complete"), Sub(box) message = Dismiss(box))
-        Assert.Equal({"1", "00:00:01,000 --> 00:00:02,000", "හඉ ටහඑරඑ", vbCrLf, "2", "බයඑ"}, window.CarbonFiberListBox3.Items.Cast(Of String)())
+        For Each run In {1, 2}
+            Click(window.CarbonFiberButton2)
+            Answer(Sub() RunUntil(Function() window.lbl.Text = "Status : 100% Complete"), Sub(box) message = Dismiss(box))
+            Assert.Equal({"1", "00:00:01,000 --> 00:00:02,000", "හඉ ටහඑරඑ", "...", "", "2", "බයඑ"}, window.CarbonFiberListBox3.Items.Cast(Of String)())
+        Next
         Assert.StartsWith("Done!", message)
         Assert.True(window.lbl.Width >= TextRenderer.MeasureText(window.lbl.Text, window.lbl.Font, Size.Empty, TextFormatFlags.NoPadding).Width)
         Assert.False(window.Timer1.Enabled)
