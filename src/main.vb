@@ -5,7 +5,7 @@ Public Class main
     Dim done As Boolean = False
     Dim convertedtext As String = Nothing
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub main_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' End stops the whole application before the form is shown.
         If CheckForInternetConnection() = False Then
             MsgBox("Please check your internet connection !", MsgBoxStyle.Critical, "No Internet connection found")
