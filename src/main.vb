@@ -63,7 +63,7 @@ Public Class main
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         ' Percentage of lines stepped so far, e.g. index 50 of 200 items gives 25.
-        CarbonFiberProgressBar1.Progress = Math.Round(Val(If(CarbonFiberListBox1.SelectedIndex = -1, CarbonFiberListBox1.Items.Count, CarbonFiberListBox1.SelectedIndex).ToString / CarbonFiberListBox1.Items.Count.ToString * 100), 0)
+        CarbonFiberProgressBar1.Progress = Math.Round(If(CarbonFiberListBox1.SelectedIndex = -1, CarbonFiberListBox1.Items.Count, CarbonFiberListBox1.SelectedIndex) / CarbonFiberListBox1.Items.Count * 100, 0)
         CarbonFiberListBox3.TopIndex = CarbonFiberListBox3.Items.Count - 1
         ' The result read here belongs to the line written into "source" on the previous tick, so
         ' each translation lags one tick behind, and the interval is the time the page gets to
@@ -135,7 +135,7 @@ Public Class main
 
     Private Sub TrackBar1_Scroll(sender As Object, e As EventArgs) Handles TrackBar1.Scroll
         ' Interval is in milliseconds: the default value 3 gives 3000, the designer's interval.
-        Timer1.Interval = Val(TrackBar1.Value * 1000)
+        Timer1.Interval = TrackBar1.Value * 1000
         CarbonFiberLabel5.Text = TrackBar1.Value & "x"
     End Sub
 
