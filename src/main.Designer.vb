@@ -37,7 +37,7 @@ Partial Class main
         Me.PictureBox3 = New System.Windows.Forms.PictureBox()
         Me.PictureBox2 = New System.Windows.Forms.PictureBox()
         Me.CarbonFiberLabel1 = New Sinhala_Sub_Machine_v2.CarbonFiberLabel()
-        Me.lbl = New Sinhala_Sub_Machine_v2.CarbonFiberLabel()
+        Me.statusLabel = New Sinhala_Sub_Machine_v2.CarbonFiberLabel()
         Me.CarbonFiberLabel4 = New Sinhala_Sub_Machine_v2.CarbonFiberLabel()
         Me.CarbonFiberLabel3 = New Sinhala_Sub_Machine_v2.CarbonFiberLabel()
         Me.CarbonFiberLabel2 = New Sinhala_Sub_Machine_v2.CarbonFiberLabel()
@@ -225,7 +225,7 @@ Partial Class main
         Me.CarbonFiberGroupBox1.Controls.Add(Me.PictureBox3)
         Me.CarbonFiberGroupBox1.Controls.Add(Me.PictureBox2)
         Me.CarbonFiberGroupBox1.Controls.Add(Me.CarbonFiberLabel1)
-        Me.CarbonFiberGroupBox1.Controls.Add(Me.lbl)
+        Me.CarbonFiberGroupBox1.Controls.Add(Me.statusLabel)
         Me.CarbonFiberGroupBox1.Customization = ""
         Me.CarbonFiberGroupBox1.Font = New System.Drawing.Font("Verdana", 8.0!)
         Me.CarbonFiberGroupBox1.Image = Nothing
@@ -277,20 +277,20 @@ Partial Class main
         Me.CarbonFiberLabel1.Text = "0 subtitle rows"
         Me.CarbonFiberLabel1.Transparent = True
         '
-        'lbl
+        'statusLabel
         '
-        Me.lbl.BackColor = System.Drawing.Color.Transparent
-        Me.lbl.Colors = New Sinhala_Sub_Machine_v2.Bloom(-1) {}
-        Me.lbl.Customization = ""
-        Me.lbl.Font = New System.Drawing.Font("Verdana", 8.0!)
-        Me.lbl.Image = Nothing
-        Me.lbl.Location = New System.Drawing.Point(29, 49)
-        Me.lbl.Name = "lbl"
-        Me.lbl.NoRounding = False
-        Me.lbl.Size = New System.Drawing.Size(91, 14)
-        Me.lbl.TabIndex = 17
-        Me.lbl.Text = "Status : Ready"
-        Me.lbl.Transparent = True
+        Me.statusLabel.BackColor = System.Drawing.Color.Transparent
+        Me.statusLabel.Colors = New Sinhala_Sub_Machine_v2.Bloom(-1) {}
+        Me.statusLabel.Customization = ""
+        Me.statusLabel.Font = New System.Drawing.Font("Verdana", 8.0!)
+        Me.statusLabel.Image = Nothing
+        Me.statusLabel.Location = New System.Drawing.Point(29, 49)
+        Me.statusLabel.Name = "statusLabel"
+        Me.statusLabel.NoRounding = False
+        Me.statusLabel.Size = New System.Drawing.Size(91, 14)
+        Me.statusLabel.TabIndex = 17
+        Me.statusLabel.Text = "Status : Ready"
+        Me.statusLabel.Transparent = True
         '
         'CarbonFiberLabel4
         '
@@ -576,7 +576,7 @@ Partial Class main
     Friend WithEvents CarbonFiberLabel2 As Sinhala_Sub_Machine_v2.CarbonFiberLabel
     Friend WithEvents CarbonFiberLabel4 As Sinhala_Sub_Machine_v2.CarbonFiberLabel
     Friend WithEvents CarbonFiberLabel3 As Sinhala_Sub_Machine_v2.CarbonFiberLabel
-    Friend WithEvents lbl As Sinhala_Sub_Machine_v2.CarbonFiberLabel
+    Friend WithEvents statusLabel As Sinhala_Sub_Machine_v2.CarbonFiberLabel
     Friend WithEvents CarbonFiberGroupBox1 As Sinhala_Sub_Machine_v2.CarbonFiberGroupBox
     Friend WithEvents CarbonFiberGroupBox2 As Sinhala_Sub_Machine_v2.CarbonFiberGroupBox
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox

@@ -1,7 +1,7 @@
 Imports System.IO
 Imports System.Text
 Public Class main
-    Dim op As New OpenFileDialog
+    Dim openDialog As New OpenFileDialog
     Dim done As Boolean = False
     Dim convertedtext As String = Nothing
 
@@ -15,12 +15,12 @@ Public Class main
 
     Private Sub CarbonFiberButton1_Click(sender As Object, e As EventArgs) Handles CarbonFiberButton1.Click
         Try
-            op.Filter = "Subtitle Files|*.srt;*.sub;*.sbv;*.mpsub;*.lrc;*.cap"
-            op.ShowDialog()
-            CarbonFiberTextBox1.Text = op.FileName
+            openDialog.Filter = "Subtitle Files|*.srt;*.sub;*.sbv;*.mpsub;*.lrc;*.cap"
+            openDialog.ShowDialog()
+            CarbonFiberTextBox1.Text = openDialog.FileName
             ' The dialog result is not checked; an empty FileName makes ReadAllLines throw, and
             ' the catch block resets the lists and buttons.
-            Dim lines As String() = IO.File.ReadAllLines(op.FileName)
+            Dim lines As String() = IO.File.ReadAllLines(openDialog.FileName)
             CarbonFiberListBox1.Items.Clear()
             CarbonFiberListBox3.Items.Clear()
             CarbonFiberListBox1.Items.AddRange(lines)
@@ -31,7 +31,7 @@ Public Class main
             CarbonFiberButton3.Visible = False
             CarbonFiberButton4.Visible = False
             TrackBar1.Enabled = True
-            lbl.Text = "Status : Ready"
+            statusLabel.Text = "Status : Ready"
         Catch ex As Exception
             MsgBox(ex.Message)
             CarbonFiberListBox1.Items.Clear()
@@ -54,7 +54,7 @@ Public Class main
             CarbonFiberButton3.Enabled = False
             CarbonFiberButton4.Visible = True
             CarbonFiberButton3.Visible = False
-            lbl.Text = "Status : Running"
+            statusLabel.Text = "Status : Running"
             wb.Document.GetElementById("source").SetAttribute("Value", "")
         Catch ex As Exception
             Exit Sub
@@ -85,7 +85,7 @@ Public Class main
             CarbonFiberButton3.Visible = False
             CarbonFiberButton4.Visible = False
             CarbonFiberProgressBar1.Progress = 0
-            lbl.Text = "Status : 100% Complete"
+            statusLabel.Text = "Status : 100% Complete"
         Else
             ' After the last line the selection is cleared (-1), so that line is handled too.
             If CarbonFiberListBox1.SelectedIndex > -1 Then
@@ -116,7 +116,7 @@ Public Class main
     End Sub
 
     Private Sub CarbonFiberButton3_Click(sender As Object, e As EventArgs) Handles CarbonFiberButton3.Click
-        lbl.Text = "Status : Running"
+        statusLabel.Text = "Status : Running"
         Timer1.Enabled = True
         CarbonFiberButton4.Enabled = True
         CarbonFiberButton3.Enabled = False
@@ -125,7 +125,7 @@ Public Class main
     End Sub
 
     Private Sub CarbonFiberButton4_Click(sender As Object, e As EventArgs) Handles CarbonFiberButton4.Click
-        lbl.Text = "Status : Paused"
+        statusLabel.Text = "Status : Paused"
         Timer1.Enabled = False
         CarbonFiberButton4.Enabled = False
         CarbonFiberButton3.Enabled = True
@@ -147,19 +147,19 @@ Public Class main
 
     Private Sub CarbonFiberButton6_Click(sender As Object, e As EventArgs) Handles CarbonFiberButton6.Click
         Try
-            Dim myObject As Object
-            Dim s As New SaveFileDialog
+            Dim item As Object
+            Dim saveDialog As New SaveFileDialog
 
-            s.Filter = "Subtitle Files|*.srt;*.sub;*.sbv;*.mpsub;*.lrc;*.cap"
-            s.InitialDirectory = op.FileName
-            s.RestoreDirectory = True
-            If s.ShowDialog() = DialogResult.OK Then
+            saveDialog.Filter = "Subtitle Files|*.srt;*.sub;*.sbv;*.mpsub;*.lrc;*.cap"
+            saveDialog.InitialDirectory = openDialog.FileName
+            saveDialog.RestoreDirectory = True
+            If saveDialog.ShowDialog() = DialogResult.OK Then
                 Dim sb As StringBuilder = New StringBuilder
-                For Each myObject In CarbonFiberListBox3.Items
+                For Each item In CarbonFiberListBox3.Items
                     ' Each item goes on its own line in the saved file.
-                    sb.AppendLine(myObject)
-                Next myObject
-                IO.File.WriteAllText(s.FileName, sb.ToString())
+                    sb.AppendLine(item)
+                Next item
+                IO.File.WriteAllText(saveDialog.FileName, sb.ToString())
             Else
                 'User clicked cancel
             End If
@@ -185,7 +185,7 @@ Public Class main
     End Function
 
     ' True when the line holds a letter, so that it has words to translate.
-    Public Function CheckForAlphaCharacters(ByVal StringToCheck As String) As Boolean
-        Return StringToCheck.Any(AddressOf Char.IsLetter)
+    Public Function CheckForAlphaCharacters(line As String) As Boolean
+        Return line.Any(AddressOf Char.IsLetter)
     End Function
 End Class

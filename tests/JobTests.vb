@@ -41,7 +41,7 @@ Public Class JobTests
         Assert.Equal({"1", "00:00:01,000 --> 00:00:02,000", "Hi there", ""}, window.CarbonFiberListBox1.Items.Cast(Of String)())
         Assert.Empty(window.CarbonFiberListBox3.Items)
         Assert.Equal("4 subtitle rows", window.CarbonFiberLabel1.Text)
-        Assert.Equal("Status : Ready", window.lbl.Text)
+        Assert.Equal("Status : Ready", window.statusLabel.Text)
         Assert.True(window.CarbonFiberButton2.Enabled)
         Assert.False(window.CarbonFiberButton3.Visible OrElse window.CarbonFiberButton4.Visible)
         Assert.True(window.TrackBar1.Enabled)
@@ -65,11 +65,11 @@ Public Class JobTests
         Dim message As String = Nothing
         For Each run In {1, 2}
             Click(window.CarbonFiberButton2)
-            Answer(Sub() RunUntil(Function() window.lbl.Text = "Status : 100% Complete"), Sub(box) message = Dismiss(box))
+            Answer(Sub() RunUntil(Function() window.statusLabel.Text = "Status : 100% Complete"), Sub(box) message = Dismiss(box))
             Assert.Equal({"1", "00:00:01,000 --> 00:00:02,000", "හඉ ටහඑරඑ", "...", "", "2", "බයඑ"}, window.CarbonFiberListBox3.Items.Cast(Of String)())
         Next
         Assert.StartsWith("Done!", message)
-        Assert.True(window.lbl.Width >= TextRenderer.MeasureText(window.lbl.Text, window.lbl.Font, Size.Empty, TextFormatFlags.NoPadding).Width)
+        Assert.True(window.statusLabel.Width >= TextRenderer.MeasureText(window.statusLabel.Text, window.statusLabel.Font, Size.Empty, TextFormatFlags.NoPadding).Width)
         Assert.False(window.Timer1.Enabled)
         Assert.True(window.CarbonFiberButton2.Enabled)
         Assert.Equal(0.0, window.CarbonFiberProgressBar1.Progress)
@@ -79,7 +79,7 @@ Public Class JobTests
     Public Sub StartOverWithNothingLoadedDoesNothing()
         Click(window.CarbonFiberButton2)
         Assert.False(window.Timer1.Enabled)
-        Assert.Equal("Status : Ready", window.lbl.Text)
+        Assert.Equal("Status : Ready", window.statusLabel.Text)
     End Sub
 
     <Fact>
@@ -88,12 +88,12 @@ Public Class JobTests
         Click(window.CarbonFiberButton2)
         Click(window.CarbonFiberButton4)
         Assert.False(window.Timer1.Enabled)
-        Assert.Equal("Status : Paused", window.lbl.Text)
+        Assert.Equal("Status : Paused", window.statusLabel.Text)
         Assert.True(window.CarbonFiberButton3.Visible AndAlso window.CarbonFiberButton3.Enabled)
         Assert.False(window.CarbonFiberButton4.Visible)
         Click(window.CarbonFiberButton3)
         Assert.True(window.Timer1.Enabled)
-        Assert.Equal("Status : Running", window.lbl.Text)
+        Assert.Equal("Status : Running", window.statusLabel.Text)
         Assert.True(window.CarbonFiberButton4.Visible AndAlso window.CarbonFiberButton4.Enabled)
         Assert.False(window.CarbonFiberButton3.Visible)
     End Sub
